@@ -267,7 +267,7 @@ Partial Class Form1
         '
         Me.MenuItem1.Index = 0
         Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem3, Me.MenuItem4, Me.MenuItem5})
-        Me.MenuItem1.Text = "設定(S)"
+        Me.MenuItem1.Text = "設定(&S)"
         '
         'MenuItem3
         '
