@@ -133,10 +133,10 @@ Public Class Form1
             EndMinute = EndMinute - 60
         End If
         EndHour = EndHour + StartHour + HourLimit
-        ' Only one day is removed. The wrap is correct while the hour sum stays below 48.
-        If EndHour > 23 Then
+        ' A day is removed until the hour is below 24, as a limit may run past a day.
+        Do While EndHour > 23
             EndHour = EndHour - 24
-        End If
+        Loop
         Select Case Chinese
             Case True
                 If EndHour = 0 Then
